@@ -9,7 +9,7 @@ Public Class Dialog_Config
     Private Config_All As String
     Private Config_Array() As String
 
-    Private Sub configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Dialog_Config_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists(FileName) = True Then
             TextRead = New StreamReader(FileName, System.Text.Encoding.UTF8)
             Config_All = TextRead.ReadToEnd
