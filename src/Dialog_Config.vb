@@ -52,8 +52,7 @@ Public Class Dialog_Config
     End Sub
 
     Private Sub Button_Select_Local_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Select_Local.Click
-        Dim dialog_button As System.Windows.Forms.DialogResult = Me.FolderBrowserDialog1.ShowDialog
-        If dialog_button = Windows.Forms.DialogResult.OK Then
+        If Me.FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Local_Dir_Name = Me.FolderBrowserDialog1.SelectedPath
         Else
             ' On cancel the text box keeps its previous value.
@@ -64,8 +63,7 @@ Public Class Dialog_Config
     End Sub
 
     Private Sub Button_Select_Nouhin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Select_Nouhin.Click
-        Dim dialog_button As System.Windows.Forms.DialogResult = Me.FolderBrowserDialog2.ShowDialog
-        If dialog_button = Windows.Forms.DialogResult.OK Then
+        If Me.FolderBrowserDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
             Nouhin_Dir_Name = Me.FolderBrowserDialog2.SelectedPath
         Else
             Exit Sub
